@@ -20,7 +20,7 @@ Public Class UCFABMacroKey
         lblKeys = New System.Windows.Forms.Label(4) {}
         For i = 0 To 4
             lblKeys(i) = New System.Windows.Forms.Label()
-            lblKeys(i).SetBounds(KeyLefts(i), 0, 110, 23)
+            lblKeys(i).SetBounds(KeyLefts(i), 0, 100, 23)
             lblKeys(i).TextAlign = Drawing.ContentAlignment.MiddleLeft
             Controls.Add(lblKeys(i))
         Next
