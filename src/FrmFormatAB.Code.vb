@@ -161,45 +161,38 @@ Partial Class FrmFormatAB
         ShowTable(New CFormatAB())
     End Sub
 
+    ' Runs a job on a table file; a job that fails shows its message and changes nothing more.
+    Private Sub FileJob(ByVal Title As String, ByVal Job As Action)
+        Try
+            Job()
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Try
-                OpenTable(OpenFileDialog1.FileName)
-            Catch ex As Exception
-                MessageBox.Show(Me, ex.Message, "Open", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End Try
+            FileJob("Open", Sub() OpenTable(OpenFileDialog1.FileName))
         End If
     End Sub
 
     Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
         If TableFileName Is Nothing = True Then
             mnuSaveAs_Click(sender, e)
-            Exit Sub
+        Else
+            FileJob("Save", Sub() SaveTable(TableFileName))
         End If
-        Try
-            SaveTable(TableFileName)
-        Catch ex As Exception
-            MessageBox.Show(Me, ex.Message, "Save", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
     End Sub
 
     Private Sub mnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveAs.Click
         If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Try
-                SaveTable(SaveFileDialog1.FileName)
-            Catch ex As Exception
-                MessageBox.Show(Me, ex.Message, "Save As", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End Try
+            FileJob("Save As", Sub() SaveTable(SaveFileDialog1.FileName))
         End If
     End Sub
 
     Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
         If ImportFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Try
-                ImportMatrices(ImportFileDialog1.FileName)
-            Catch ex As Exception
-                MessageBox.Show(Me, ex.Message, "Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End Try
+            FileJob("Import", Sub() ImportMatrices(ImportFileDialog1.FileName))
         End If
     End Sub
 
