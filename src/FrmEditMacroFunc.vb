@@ -117,9 +117,9 @@ Public Class FrmEditMacroFunc
                     ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(&H10))
                 End If
                 ScanCodeEntry.USBCode0 = CByte(hexUSBCodeLow.Value)
-                ' Clearing bits 7 to 6 keeps the I2C page radio as the only source of the page
-                ' bits.
-                hexPS2Set1.Value = hexPS2Set1.Value And &H3F
+                ' The high code is cut to its low nibble, as the USB one is, so the page bits (7 to
+                ' 6) and the report-disable bit (4) come only from the I2C radios and box.
+                hexPS2Set1.Value = hexPS2Set1.Value And &HF
                 If rbI2cPage1.Checked = True Then
                     ScanCodeEntry.PS2Set1Code = CByte(&H40 Or hexPS2Set1.Value)
                 End If

@@ -78,8 +78,24 @@ Public Class FrmEditMacroFuncTests
                                                                  Dialog.hexPS2Set2.Value = &H12
                                                                  Dialog.hexPS2Set3.Value = &H34
                                                              End Sub)
-        ' The high USB code keeps its low nibble, the I2C code its low six bits.
+        ' Both high codes keep their low nibble.
         AssertEntry(New Byte() {&H9, &H53, &H2A, &H95, &H12, &H34}, Entry)
+    End Sub
+
+    <Fact>
+    Public Sub NormalKeyI2cHighCodeDoesNotTurnOnReportDisable()
+        Dim Entry = EditEntry(NewEntry(0, 0, 0, 0, 0, 0), Sub(Dialog)
+                                                              Dialog.rbNormalKey.Checked = True
+                                                              Dialog.hexPS2Set1.Value = &H1A
+                                                          End Sub)
+        AssertEntry(New Byte() {0, 0, 0, &HA, 0, 0}, Entry)
+        Dim ReportDisable As Boolean = True, High As Long
+        EditEntry(Entry, Sub(Dialog)
+                             ReportDisable = Dialog.chkI2cReportDis.Checked
+                             High = Dialog.hexPS2Set1.Value
+                         End Sub, False)
+        Assert.False(ReportDisable)
+        Assert.Equal(&HAL, High)
     End Sub
 
     <Fact>
