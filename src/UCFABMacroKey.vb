@@ -57,7 +57,7 @@ Public Class UCFABMacroKey
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim Dialog As New FrmEditMacroFunc()
         Dialog.ScanCodeEntry = Entry
-        If Dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK AndAlso Entry IsNot Nothing Then
+        If Dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ShowEntry()
         End If
         Dialog.Dispose()
