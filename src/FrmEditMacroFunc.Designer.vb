@@ -149,7 +149,7 @@ Partial Class FrmEditMacroFunc
         '
         Me.cboMacroType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboMacroType.FormattingEnabled = True
-        Me.cboMacroType.Items.AddRange(New Object() {"Make All Break All", "Sequential at Press"})
+        Me.cboMacroType.Items.AddRange(New Object() {"Make All Break All", "Sequential at Press", "Sequential at Release"})
         Me.cboMacroType.Location = New System.Drawing.Point(5, 35)
         Me.cboMacroType.Name = "cboMacroType"
         Me.cboMacroType.Size = New System.Drawing.Size(121, 21)

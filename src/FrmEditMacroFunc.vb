@@ -43,13 +43,16 @@ Public Class FrmEditMacroFunc
                         End If
                     End If
                 End If
-                ' Bit 7 marks a macro, and bit 4 (144 = 128 + 16) marks sequential-at-press. The
-                ' low bits hold CodeType, so Make All Break All with two keys gives &H82.
+                ' Bit 7 marks a macro, bit 4 (144 = 128 + 16) marks sequential-at-press and bit 5
+                ' (160 = 128 + 32) sequential-at-release, as Load reads them. The low bits hold
+                ' CodeType, so Make All Break All with two keys gives &H82.
                 Select Case cboMacroType.SelectedIndex
                     Case 0
                         ScanCodeEntry.Flag = CByte(128 + CodeType)
                     Case 1
                         ScanCodeEntry.Flag = CByte(144 + CodeType)
+                    Case 2
+                        ScanCodeEntry.Flag = CByte(160 + CodeType)
                 End Select
             End If
             If rbFunctionKey.Checked = True Then

@@ -28,6 +28,7 @@ Public Class FrmEditMacroFuncTests
     <Theory>
     <InlineData(0, 0, &H82)>
     <InlineData(1, 4, &H95)>
+    <InlineData(2, 4, &HA5)>
     Public Sub MacroStoresKeysAndCodeTypeInFlag(ByVal MacroType As Integer, ByVal Key4 As Integer, ByVal Flag As Integer)
         ' Key 0 is left zero: the code type still counts up to the last key that is set.
         Dim Entry = EditEntry(NewEntry(0, 9, 9, 9, 9, 9), Sub(Dialog)
@@ -109,6 +110,7 @@ Public Class FrmEditMacroFuncTests
 
     <Theory>
     <InlineData(&H93, 4, 5, 6, 0, 0)>
+    <InlineData(&HA2, 4, 5, 0, 0, 0)>
     <InlineData(&H40, &H55, 7, 2, 6, 9)>
     <InlineData(&HC0, &H5F, &H4A, 0, 0, 0)>
     <InlineData(&HD, &H9A, &H2A, &H55, &H12, &H34)>
