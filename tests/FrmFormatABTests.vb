@@ -70,6 +70,14 @@ Public Class FrmFormatABTests
     End Sub
 
     <Fact>
+    Public Sub TheCopyKeyInAFieldIsLeftToTheField()
+        Dim Window = NewWindow()
+        ' A key that the window's menu takes as a shortcut never reaches the focused field.
+        Dim ProcessCmdKey = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.False(CBool(ProcessCmdKey.Invoke(Window.hexMfrData0, New Object() {New Message(), Keys.Control Or Keys.C})))
+    End Sub
+
+    <Fact>
     Public Sub HeaderAndSFuncValuesAreSavedAtTheirOffsetsAndComeBackOnOpen()
         Dim Window = NewWindow()
         Window.hexMfrData5.Value = &H5A
