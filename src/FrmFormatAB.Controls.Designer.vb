@@ -1144,7 +1144,7 @@ Partial Class FrmFormatAB
     Friend WithEvents mnuSaveAs As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuImport As System.Windows.Forms.MenuItem
-    Friend WithEvents mnuClose As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExitSeparator As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem

@@ -81,7 +81,7 @@ Partial Class FrmFormatAB
         Me.mnuSaveAs = New System.Windows.Forms.MenuItem()
         Me.MenuItem1 = New System.Windows.Forms.MenuItem()
         Me.mnuImport = New System.Windows.Forms.MenuItem()
-        Me.mnuClose = New System.Windows.Forms.MenuItem()
+        Me.mnuExitSeparator = New System.Windows.Forms.MenuItem()
         Me.mnuExit = New System.Windows.Forms.MenuItem()
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuAbout = New System.Windows.Forms.MenuItem()

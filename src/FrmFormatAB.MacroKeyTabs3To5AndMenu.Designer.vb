@@ -802,7 +802,7 @@ Partial Class FrmFormatAB
         'mnuFile
         '
         Me.mnuFile.Index = 0
-        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.mnuSaveAs, Me.MenuItem1, Me.mnuImport, Me.mnuClose, Me.mnuExit})
+        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.mnuSaveAs, Me.MenuItem1, Me.mnuImport, Me.mnuExitSeparator, Me.mnuExit})
         Me.mnuFile.MergeType = System.Windows.Forms.MenuMerge.MergeItems
         Me.mnuFile.Text = "&File"
         '
@@ -845,12 +845,12 @@ Partial Class FrmFormatAB
         Me.mnuImport.Index = 5
         Me.mnuImport.Text = "&Import Matrix0 to Matrix3 From..."
         '
-        'mnuClose
+        'mnuExitSeparator
         '
-        Me.mnuClose.Index = 6
-        Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.None
-        Me.mnuClose.Text = "-"
+        Me.mnuExitSeparator.Index = 6
+        Me.mnuExitSeparator.MergeOrder = 4
+        Me.mnuExitSeparator.Shortcut = System.Windows.Forms.Shortcut.None
+        Me.mnuExitSeparator.Text = "-"
         '
         'mnuExit
         '
