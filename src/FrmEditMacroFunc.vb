@@ -61,16 +61,16 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.Flag = &H40
                 ScanCodeEntry.USBCode1 = 0
                 If chkMake0.Checked = True Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(1))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or 1)
                 End If
                 If chkMake2.Checked = True Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(4))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or 4)
                 End If
                 If chkBreak0.Checked = True Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(&H10))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H10)
                 End If
                 If chkBreak2.Checked = True Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(&H40))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H40)
                 End If
                 ' Function 0 and its parameter go in USBCode0 and PS2Set1Code. Function 2 and its
                 ' parameter go in PS2Set2Code and PS2Set3Code.
@@ -117,7 +117,7 @@ Public Class FrmEditMacroFunc
                     ScanCodeEntry.USBCode1 = CByte(&H80 Or hexUSBCodeHigh.Value)
                 End If
                 If chkUsbReportDis.Checked = True Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(&H10))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H10)
                 End If
                 ScanCodeEntry.USBCode0 = CByte(hexUSBCodeLow.Value)
                 ' The high code is cut to its low nibble, as the USB one is, so the page bits (7 to
@@ -133,7 +133,7 @@ Public Class FrmEditMacroFunc
                     ScanCodeEntry.PS2Set1Code = CByte(&H80 Or hexPS2Set1.Value)
                 End If
                 If chkI2cReportDis.Checked = True Then
-                    ScanCodeEntry.PS2Set1Code = CByte(ScanCodeEntry.PS2Set1Code Or CByte(&H10))
+                    ScanCodeEntry.PS2Set1Code = CByte(ScanCodeEntry.PS2Set1Code Or &H10)
                 End If
                 ScanCodeEntry.PS2Set3Code = CByte(hexPS2Set3.Value)
                 ScanCodeEntry.PS2Set2Code = CByte(hexPS2Set2.Value)
@@ -256,10 +256,10 @@ Public Class FrmEditMacroFunc
                 chkBreak2.Checked = (ScanCodeEntry.USBCode1 And &H40) = &H40
                 ' Setting SelectedIndex from a stored byte requires the list to be long enough.
                 ' Otherwise WinForms throws ArgumentOutOfRangeException.
-                cboFunc0Param.SelectedIndex = CInt(ScanCodeEntry.PS2Set1Code)
-                cboFunc2Param.SelectedIndex = CInt(ScanCodeEntry.PS2Set3Code)
-                cboFunc0.SelectedIndex = CInt(ScanCodeEntry.USBCode0)
-                cboFunc2.SelectedIndex = CInt(ScanCodeEntry.PS2Set2Code)
+                cboFunc0Param.SelectedIndex = ScanCodeEntry.PS2Set1Code
+                cboFunc2Param.SelectedIndex = ScanCodeEntry.PS2Set3Code
+                cboFunc0.SelectedIndex = ScanCodeEntry.USBCode0
+                cboFunc2.SelectedIndex = ScanCodeEntry.PS2Set2Code
             ElseIf (ScanCodeEntry.Flag And &HC0) = &H80 Then
                 Select Case (ScanCodeEntry.Flag And &H30)
                     Case 0
@@ -270,15 +270,15 @@ Public Class FrmEditMacroFunc
                         cboMacroType.SelectedIndex = 2
                 End Select
                 rbMacroKey.Checked = True
-                cboKey0.SelectedIndex = CInt(ScanCodeEntry.USBCode1)
-                cboKey1.SelectedIndex = CInt(ScanCodeEntry.USBCode0)
-                cboKey2.SelectedIndex = CInt(ScanCodeEntry.PS2Set1Code)
-                cboKey3.SelectedIndex = CInt(ScanCodeEntry.PS2Set2Code)
-                cboKey4.SelectedIndex = CInt(ScanCodeEntry.PS2Set3Code)
+                cboKey0.SelectedIndex = ScanCodeEntry.USBCode1
+                cboKey1.SelectedIndex = ScanCodeEntry.USBCode0
+                cboKey2.SelectedIndex = ScanCodeEntry.PS2Set1Code
+                cboKey3.SelectedIndex = ScanCodeEntry.PS2Set2Code
+                cboKey4.SelectedIndex = ScanCodeEntry.PS2Set3Code
             ElseIf (ScanCodeEntry.Flag And &HC0) = &HC0 Then
                 rbNumlockShift.Checked = True
-                cboNumlockShiftOffKey.SelectedIndex = CInt(ScanCodeEntry.USBCode1)
-                cboNumlockShiftOnKey.SelectedIndex = CInt(ScanCodeEntry.USBCode0)
+                cboNumlockShiftOffKey.SelectedIndex = ScanCodeEntry.USBCode1
+                cboNumlockShiftOnKey.SelectedIndex = ScanCodeEntry.USBCode0
             Else
                 rbNormalKey.Checked = True
                 If (ScanCodeEntry.Flag And &H8) <> 0 Then
